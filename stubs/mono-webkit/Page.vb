@@ -7,13 +7,29 @@ Imports System.Text.RegularExpressions
 Friend Class Page
     Implements IDocument, IElement
 
-    Public Sub New(address As String, html As String)
+    Private ReadOnly browser As WebBrowser
+    Private html As String
+
+    Public Sub New(browser As WebBrowser, address As String, html As String)
+        Me.browser = browser
         Url = address
-        OuterHTML = html
+        Me.html = html
     End Sub
 
     Public ReadOnly Property Url As String Implements IDocument.Url
+    Public ReadOnly Property Written As Boolean
+
+    ' Writing the page (WebBrowser.DocumentText) puts the new HTML in its place and ends any load.
     Public Property OuterHTML As String Implements IElement.OuterHTML
+        Get
+            Return html
+        End Get
+        Set(value As String)
+            html = value
+            _Written = True
+            browser.Stop()
+        End Set
+    End Property
 
     Public Property Title As String Implements IDocument.Title
         Get

@@ -12,10 +12,11 @@ Public Class WebBrowser
     Implements INavigation
 
     Private context As SynchronizationContext
-    Private page As New Page("about:blank", "")
+    Private page As New Page(Me, "about:blank", "")
     Private ReadOnly pages As New List(Of String)
     Private index As Integer = -1
     Private loadNumber As Integer
+    Private loading As Boolean
 
     Public Overrides ReadOnly Property Document As IDocument
         Get
@@ -41,18 +42,29 @@ Public Class WebBrowser
         If Uri.TryCreate(address, UriKind.Absolute, checked) Then Start(address, -1)
     End Sub
 
-    ' Loads the address on a worker thread; the events follow on the UI thread unless a newer
-    ' load or Stop has taken over. target is the list entry being revisited, or -1 for a new one.
+    ' Starts a load that raises its events on the UI thread, as a real engine's do; target is the
+    ' list entry being revisited, or -1 for a new one.
     Private Sub Start(address As String, target As Integer)
         loadNumber += 1
         Dim number As Integer = loadNumber
+        loading = True
         context = If(SynchronizationContext.Current, context)
         context.Post(Sub()
                          If number <> loadNumber Then Return
                          OnLoadStarted(address)
                          OnProgressChanged(0)
-                         ThreadPool.QueueUserWorkItem(Sub() context.Post(Sub() Commit(number, address, Fetch(address), target), Nothing))
+                         Fetch(number, address, Sub(html) Commit(address, html, target))
                      End Sub, Nothing)
+    End Sub
+
+    ' Fetches the address on a worker thread, then hands its HTML to done on the UI thread, unless
+    ' a newer load, Stop or a written document has taken over.
+    Private Sub Fetch(number As Integer, address As String, done As Action(Of String))
+        context = If(SynchronizationContext.Current, context)
+        ThreadPool.QueueUserWorkItem(Sub()
+                                         Dim html As String = Fetch(address)
+                                         context.Post(Sub() If number = loadNumber Then done(html), Nothing)
+                                     End Sub)
     End Sub
 
     Private Shared Function Fetch(address As String) As String
@@ -67,8 +79,8 @@ Public Class WebBrowser
         End Try
     End Function
 
-    Private Sub Commit(number As Integer, address As String, html As String, target As Integer)
-        If number <> loadNumber Then Return
+    Private Sub Commit(address As String, html As String, target As Integer)
+        loading = False
         If target < 0 Then
             pages.RemoveRange(index + 1, pages.Count - index - 1)
             pages.Add(address)
@@ -76,7 +88,7 @@ Public Class WebBrowser
         Else
             index = target
         End If
-        page = New Page(address, html)
+        page = New Page(Me, address, html)
         OnLoadCommited(address)
         OnProgressChanged(100)
         OnLoadFinished(address)
@@ -106,12 +118,24 @@ Public Class WebBrowser
         End Get
     End Property
 
+    ' As on the browser's original platform, a reload raises no navigation events: the current
+    ' page is fetched again and its text replaced. Mono's WebBrowser also asks for one whenever the
+    ' form is disabled or enabled, as around a dialog: a page that is still loading, or that was
+    ' written, stays as it is.
     Public Sub Reload(opt As ReloadOption) Implements INavigation.Reload
-        If index >= 0 Then Start(pages(index), index)
+        If loading OrElse page.Written Then Return
+        loadNumber += 1
+        Dim address As String = page.Url
+        Fetch(loadNumber, address, Sub(html)
+                                       page = New Page(Me, address, html)
+                                       OnProgressChanged(100)
+                                   End Sub)
     End Sub
 
+    ' Ends a load that has not finished; a document written through DocumentText ends it too.
     Public Sub [Stop]() Implements INavigation.Stop
         loadNumber += 1
+        loading = False
     End Sub
 
     Public Overrides Sub Shutdown()
