@@ -57,6 +57,11 @@ Public MustInherit Class UI
         target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub
 
+    ' Presses a key combination on a window, as the keyboard would, for the menus' shortcuts.
+    Protected Shared Sub Shortcut(window As Form, keys As Keys)
+        GetType(Form).GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(window, {Message.Create(window.Handle, &H100, CType(keys, IntPtr), IntPtr.Zero), keys})
+    End Sub
+
     ' Runs action while the modal windows that it opens are answered in turn; returns their titles.
     Protected Shared Function Answering(action As Action, ParamArray answers() As Action(Of Form)) As List(Of String)
         Dim answered As New List(Of Form)
