@@ -2,7 +2,6 @@
 ' WebBrowser loads it when MONO_BROWSER_ENGINE=webkit is set. It fetches pages for real and raises
 ' the engine's events on the UI thread; its IWebBrowser side is the base class in
 ' stubs/mono-webkit-engine.
-Imports System.Collections.Generic
 Imports System.Net
 Imports System.Text.RegularExpressions
 Imports System.Threading

@@ -12,7 +12,7 @@ Public Class GameTests
         Open()
         Dim game = Play()
         For Each picture In {game.PictureBox1, game.PictureBox2, game.PictureBox3, game.PictureBox4, game.PictureBox5, game.PictureBox6}
-            Dim places As New HashSet(Of Drawing.Point)
+            Dim places As New HashSet(Of Point)
             For tries = 1 To 20
                 Raise(picture, "OnMouseEnter", EventArgs.Empty)
                 places.Add(picture.Location)
