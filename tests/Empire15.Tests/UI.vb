@@ -44,12 +44,8 @@ Public MustInherit Class UI
     Protected Shared Sub Visit(browser As Empire15.Form1, address As String)
         browser.TextBox1.Text = address
         browser.Button1.PerformClick()
-        WaitFor(Function() Loaded(browser, address))
+        WaitFor(Function() browser.WebBrowser1.Url IsNot Nothing AndAlso browser.WebBrowser1.Url.ToString() = address)
     End Sub
-
-    Protected Shared Function Loaded(browser As Empire15.Form1, address As String) As Boolean
-        Return browser.WebBrowser1.Url IsNot Nothing AndAlso browser.WebBrowser1.Url.ToString() = address
-    End Function
 
     ' Raises a control's event as the mouse or keyboard would, for instance "OnClick".
     Protected Shared Sub Raise(target As Control, method As String, e As EventArgs)
