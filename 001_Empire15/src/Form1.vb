@@ -252,6 +252,7 @@ Public Class Form1
             Dim stream As System.IO.Stream = webResp.GetResponseStream
 
             img = System.Drawing.Image.FromStream(stream)
+            webResp.Close()
 
             PictureBox1.BackgroundImage = img
 

@@ -34,6 +34,15 @@ Public Class BrowsingTests
     End Sub
 
     <Fact>
+    Public Sub SixPagesOfOneSiteLoadInARow()
+        Dim browser = Open()
+        For page = 1 To 6
+            Visit(browser, "http://localhost/page" & page)
+            Assert.NotNull(browser.PictureBox1.BackgroundImage)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub TheWordBlankEndsOnAnEmptyPage()
         Dim browser = Open()
         Visit(browser, "http://localhost/before")

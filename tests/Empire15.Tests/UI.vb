@@ -103,6 +103,7 @@ Friend Class Server
                                 Dim context = listener.GetContext()
                                 Dim path = context.Request.Url.AbsolutePath
                                 Dim body = If(path = "/favicon.ico", icon.ToArray(), System.Text.Encoding.UTF8.GetBytes("<html><head><title>" & path & "</title></head><body>" & path & "</body></html>"))
+                                context.Response.ContentLength64 = body.Length
                                 context.Response.OutputStream.Write(body, 0, body.Length)
                                 context.Response.Close()
                             Loop
