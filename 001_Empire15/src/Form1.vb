@@ -84,7 +84,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
-        WebBrowser1.Navigate(My.Settings.Search & ComboBox1.Text)
+        WebBrowser1.Navigate(My.Settings.Search & Uri.EscapeDataString(ComboBox1.Text))
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
@@ -220,9 +220,10 @@ Public Class Form1
         openBox.Title = "Open Files"
         openBox.ShowDialog(Me)
         Try
-            openBox.OpenFile()
+            openBox.OpenFile().Close()
             objectofstreamreader = File.OpenText(openBox.FileName)
             WebBrowser1.DocumentText = objectofstreamreader.ReadToEnd()
+            objectofstreamreader.Close()
         Catch myException As Exception
         End Try
     End Sub
@@ -460,11 +461,12 @@ Public Class Form1
         Text = WebBrowser1.DocumentTitle + " - Empire Open Source Web Browser 1.5"
         ProgressBar1.Visible = True
 
-        ' Case-sensitive substring test on the finished URL; navigation to Bing follows whichever
-        ' button is pressed. The Bing address does not match, so the check does not repeat.
+        ' Case-sensitive substring test on the finished URL; any answer but Yes goes on to Bing. The
+        ' Bing address does not match, so the check does not repeat.
         If e.Url.ToString.Contains("porn") Then
-            MsgBox("This site contains inappropriate content." & vbNewLine & "Would you still like to visit this site?", MsgBoxStyle.YesNoCancel, "Empire SmartDefender Experimental")
-            WebBrowser1.Navigate("http://www.bing.com")
+            If MsgBox("This site contains inappropriate content." & vbNewLine & "Would you still like to visit this site?", MsgBoxStyle.YesNoCancel, "Empire SmartDefender Experimental") <> MsgBoxResult.Yes Then
+                WebBrowser1.Navigate("http://www.bing.com")
+            End If
             On Error Resume Next
         End If
 
@@ -577,8 +579,8 @@ Public Class Form1
     End Sub
 
     Private Sub DocumentationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DocumentationToolStripMenuItem.Click
-        MsgBox("Click OK to view documentation.", MsgBoxStyle.OkCancel, "View Documentation")
-        ' Only this second question decides whether the FAQ page opens.
+        ' Cancel on the first question ends here; the FAQ page opens only on OK, then Yes.
+        If MsgBox("Click OK to view documentation.", MsgBoxStyle.OkCancel, "View Documentation") = MsgBoxResult.Cancel Then Exit Sub
         If MessageBox.Show("Are you sure you want to leave this page?", "Empire Alert", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
             WebBrowser1.Navigate("http://home.example/FAQ")
         End If

@@ -7,27 +7,27 @@ Public Class Form5
         ' fixed 956x489 window (450 client height), PictureBox1 is 44 high, so y lands in 0 to
         ' 405. Random.Next throws if its upper bound drops below its lower one, and the fixed size
         ' keeps the bounds positive.
-        PictureBox1.Location = New Point(Rnd.Next(0, Me.Width - PictureBox1.Width), Rnd.Next(0, (Me.Height - (PictureBox1.Height + (Me.Height - Me.ClientSize.Height)))))
+        PictureBox1.Location = New Point(Rnd.Next(0, Me.ClientSize.Width - PictureBox1.Width), Rnd.Next(0, (Me.Height - (PictureBox1.Height + (Me.Height - Me.ClientSize.Height)))))
     End Sub
 
     Private Sub PictureBox2_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox2.MouseEnter
-        PictureBox2.Location = New Point(Rnd.Next(0, Me.Width - PictureBox2.Width), Rnd.Next(0, (Me.Height - (PictureBox2.Height + (Me.Height - Me.ClientSize.Height)))))
+        PictureBox2.Location = New Point(Rnd.Next(0, Me.ClientSize.Width - PictureBox2.Width), Rnd.Next(0, (Me.Height - (PictureBox2.Height + (Me.Height - Me.ClientSize.Height)))))
     End Sub
 
     Private Sub PictureBox3_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox3.MouseEnter
-        PictureBox3.Location = New Point(Rnd.Next(0, Me.Width - PictureBox3.Width), Rnd.Next(0, (Me.Height - (PictureBox3.Height + (Me.Height - Me.ClientSize.Height)))))
+        PictureBox3.Location = New Point(Rnd.Next(0, Me.ClientSize.Width - PictureBox3.Width), Rnd.Next(0, (Me.Height - (PictureBox3.Height + (Me.Height - Me.ClientSize.Height)))))
     End Sub
 
     Private Sub PictureBox4_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox4.MouseEnter
-        PictureBox4.Location = New Point(Rnd.Next(0, Me.Width - PictureBox4.Width), Rnd.Next(0, (Me.Height - (PictureBox4.Height + (Me.Height - Me.ClientSize.Height)))))
+        PictureBox4.Location = New Point(Rnd.Next(0, Me.ClientSize.Width - PictureBox4.Width), Rnd.Next(0, (Me.Height - (PictureBox4.Height + (Me.Height - Me.ClientSize.Height)))))
     End Sub
 
     Private Sub PictureBox5_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox5.MouseEnter
-        PictureBox5.Location = New Point(Rnd.Next(0, Me.Width - PictureBox5.Width), Rnd.Next(0, (Me.Height - (PictureBox5.Height + (Me.Height - Me.ClientSize.Height)))))
+        PictureBox5.Location = New Point(Rnd.Next(0, Me.ClientSize.Width - PictureBox5.Width), Rnd.Next(0, (Me.Height - (PictureBox5.Height + (Me.Height - Me.ClientSize.Height)))))
     End Sub
 
     Private Sub PictureBox6_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox6.MouseEnter
-        PictureBox6.Location = New Point(Rnd.Next(0, Me.Width - PictureBox6.Width), Rnd.Next(0, (Me.Height - (PictureBox6.Height + (Me.Height - Me.ClientSize.Height)))))
+        PictureBox6.Location = New Point(Rnd.Next(0, Me.ClientSize.Width - PictureBox6.Width), Rnd.Next(0, (Me.Height - (PictureBox6.Height + (Me.Height - Me.ClientSize.Height)))))
     End Sub
 
     Private Sub form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -132,7 +132,7 @@ Public Class BrowsingTests
         Dim boxes = Answering(Sub()
                                   browser.WebBrowser1.Navigate("http://localhost/porn")
                                   WaitFor(Function() browser.TextBox1.Text = "http://www.bing.com/")
-                              End Sub, Press("Yes"))
+                              End Sub, Press("No"))
         Assert.Equal({"Empire SmartDefender Experimental"}, boxes)
     End Sub
 

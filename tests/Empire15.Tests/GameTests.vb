@@ -16,7 +16,7 @@ Public Class GameTests
             For tries = 1 To 20
                 Raise(picture, "OnMouseEnter", EventArgs.Empty)
                 places.Add(picture.Location)
-                Assert.InRange(picture.Left, 0, game.Width - picture.Width)
+                Assert.InRange(picture.Left, 0, game.ClientSize.Width - picture.Width)
                 Assert.InRange(picture.Top, 0, game.ClientSize.Height - picture.Height)
             Next
             Assert.True(places.Count > 1)

@@ -79,7 +79,7 @@ Public Class WindowTests
         Assert.Equal({"View Documentation", "Empire Alert"}, Answering(AddressOf browser.DocumentationToolStripMenuItem.PerformClick, Press("OK"), Press("No")))
         Pump(300)
         Assert.Equal("http://home.example/", browser.TextBox1.Text)
-        Answering(AddressOf browser.DocumentationToolStripMenuItem.PerformClick, Press("Cancel"), Press("Yes"))
+        Answering(AddressOf browser.DocumentationToolStripMenuItem.PerformClick, Press("OK"), Press("Yes"))
         WaitFor(Function() browser.TextBox1.Text = "http://home.example/FAQ")
     End Sub
 
