@@ -30,7 +30,7 @@ Public Class Form5
         PictureBox6.Location = New Point(Rnd.Next(0, Me.ClientSize.Width - PictureBox6.Width), Rnd.Next(0, (Me.Height - (PictureBox6.Height + (Me.Height - Me.ClientSize.Height)))))
     End Sub
 
-    Private Sub form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Randomize seeds the Visual Basic generator, not the Random held in Rnd.
         Randomize()
         Me.Text = "Easter Egg Game - Ad Hunter"
@@ -38,7 +38,7 @@ Public Class Form5
         KeyPreview = True
     End Sub
 
-    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Form5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.Alt And e.KeyCode.ToString = "W" Then
             PictureBox1.Visible = False
             PictureBox2.Visible = False
