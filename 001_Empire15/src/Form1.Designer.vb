@@ -93,7 +93,7 @@ Partial Class Form1
         Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
         Me.InternetOptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CPUStatsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PageSetupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SearchBarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NinjaNotesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -584,7 +584,7 @@ Partial Class Form1
         '
         'OptionsToolStripMenuItem
         '
-        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.IsToolStripMenuItem, Me.InternetOptionsToolStripMenuItem, Me.CPUStatsToolStripMenuItem, Me.SearchBarToolStripMenuItem})
+        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.IsToolStripMenuItem, Me.InternetOptionsToolStripMenuItem, Me.PageSetupToolStripMenuItem, Me.SearchBarToolStripMenuItem})
         Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
         Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(61, 20)
         Me.OptionsToolStripMenuItem.Text = "Options"
@@ -648,11 +648,11 @@ Partial Class Form1
         Me.InternetOptionsToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
         Me.InternetOptionsToolStripMenuItem.Text = "Internet Options"
         '
-        'CPUStatsToolStripMenuItem
+        'PageSetupToolStripMenuItem
         '
-        Me.CPUStatsToolStripMenuItem.Name = "CPUStatsToolStripMenuItem"
-        Me.CPUStatsToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
-        Me.CPUStatsToolStripMenuItem.Text = "Page Setup"
+        Me.PageSetupToolStripMenuItem.Name = "PageSetupToolStripMenuItem"
+        Me.PageSetupToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
+        Me.PageSetupToolStripMenuItem.Text = "Page Setup"
         '
         'SearchBarToolStripMenuItem
         '
@@ -1000,7 +1000,7 @@ Partial Class Form1
     Friend WithEvents EHowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SourceforgeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EstREgToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CPUStatsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PageSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents EmpireUpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FindInPageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -526,7 +526,7 @@ Public Class Form1
         Form5.Show()
     End Sub
 
-    Private Sub CPUStatsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CPUStatsToolStripMenuItem.Click
+    Private Sub PageSetupToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PageSetupToolStripMenuItem.Click
         WebBrowser1.ShowPageSetupDialog()
     End Sub
 
