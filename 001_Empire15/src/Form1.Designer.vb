@@ -98,7 +98,7 @@ Partial Class Form1
         Me.MoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NinjaNotesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EmpireUpdateToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelloToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EmpireCalendarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EstREgToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EmpireUpdateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BadIdeasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -664,7 +664,7 @@ Partial Class Form1
         '
         'MoreToolStripMenuItem
         '
-        Me.MoreToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NinjaNotesToolStripMenuItem, Me.EmpireUpdateToolStripMenuItem1, Me.HelloToolStripMenuItem, Me.EstREgToolStripMenuItem, Me.EmpireUpdateToolStripMenuItem, Me.BadIdeasToolStripMenuItem, Me.DevelopersToolStripMenuItem, Me.DocumentationToolStripMenuItem})
+        Me.MoreToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NinjaNotesToolStripMenuItem, Me.EmpireUpdateToolStripMenuItem1, Me.EmpireCalendarToolStripMenuItem, Me.EstREgToolStripMenuItem, Me.EmpireUpdateToolStripMenuItem, Me.BadIdeasToolStripMenuItem, Me.DevelopersToolStripMenuItem, Me.DocumentationToolStripMenuItem})
         Me.MoreToolStripMenuItem.Name = "MoreToolStripMenuItem"
         Me.MoreToolStripMenuItem.Size = New System.Drawing.Size(47, 20)
         Me.MoreToolStripMenuItem.Text = "More"
@@ -685,11 +685,11 @@ Partial Class Form1
         Me.EmpireUpdateToolStripMenuItem1.Size = New System.Drawing.Size(171, 22)
         Me.EmpireUpdateToolStripMenuItem1.Text = "Empire Update"
         '
-        'HelloToolStripMenuItem
+        'EmpireCalendarToolStripMenuItem
         '
-        Me.HelloToolStripMenuItem.Name = "HelloToolStripMenuItem"
-        Me.HelloToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
-        Me.HelloToolStripMenuItem.Text = "Empire Calendar"
+        Me.EmpireCalendarToolStripMenuItem.Name = "EmpireCalendarToolStripMenuItem"
+        Me.EmpireCalendarToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
+        Me.EmpireCalendarToolStripMenuItem.Text = "Empire Calendar"
         '
         'EstREgToolStripMenuItem
         '
@@ -1018,6 +1018,6 @@ Partial Class Form1
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents EmpireUpdateToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents HelloToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EmpireCalendarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -594,7 +594,7 @@ Public Class Form1
         WebBrowser1.Navigate(My.Settings.DefaultURL)
         TextBox1.Text = "about:Home"
         ' The date text is set once at load and is not refreshed later.
-        HelloToolStripMenuItem.Text = Date.Now.ToLongDateString
+        EmpireCalendarToolStripMenuItem.Text = Date.Now.ToLongDateString
         If My.Settings.Search = "http://www.bing.com/search?q=" Then
             ComboBox1.Text = "Search the Web with Bing"
         End If
@@ -617,7 +617,7 @@ Public Class Form1
         Form11.Show()
     End Sub
 
-    Private Sub HelloToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HelloToolStripMenuItem.Click
+    Private Sub EmpireCalendarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EmpireCalendarToolStripMenuItem.Click
         Form12.Show()
     End Sub
 

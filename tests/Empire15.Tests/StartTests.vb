@@ -5,7 +5,7 @@ Public Class StartTests
     Public Sub LoadOpensTheHomePageAndShowsTodayAndTheDefaultEnginesPlaceholder()
         Dim browser = Open()
         Assert.True(browser.Visible)
-        Assert.Equal(Date.Now.ToLongDateString, browser.HelloToolStripMenuItem.Text)
+        Assert.Equal(Date.Now.ToLongDateString, browser.EmpireCalendarToolStripMenuItem.Text)
         Assert.Equal("Search the Web with Bing", browser.ComboBox1.Text)
         Assert.EndsWith(" - Empire Open Source Web Browser 1.5", browser.Text)
     End Sub

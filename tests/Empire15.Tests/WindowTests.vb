@@ -9,7 +9,7 @@ Public Class WindowTests
                      (browser.EmpireUpdateToolStripMenuItem, "Useless Timer"),
                      (browser.InternetOptionsToolStripMenuItem, "Internet Options"),
                      (browser.EmpireUpdateToolStripMenuItem1, "Empire Update"),
-                     (browser.HelloToolStripMenuItem, "Empire Calendar")}
+                     (browser.EmpireCalendarToolStripMenuItem, "Empire Calendar")}
         For Each item In items
             item.Item1.PerformClick()
             Assert.Contains(Application.OpenForms.Cast(Of Form), Function(window) window.Visible AndAlso window.Text = item.Item2)
