@@ -99,7 +99,7 @@ Partial Class Form1
         Me.NinjaNotesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EmpireUpdateToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.EmpireCalendarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EstREgToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EasterEggToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EmpireUpdateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BadIdeasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DevelopersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -664,7 +664,7 @@ Partial Class Form1
         '
         'MoreToolStripMenuItem
         '
-        Me.MoreToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NinjaNotesToolStripMenuItem, Me.EmpireUpdateToolStripMenuItem1, Me.EmpireCalendarToolStripMenuItem, Me.EstREgToolStripMenuItem, Me.EmpireUpdateToolStripMenuItem, Me.BadIdeasToolStripMenuItem, Me.DevelopersToolStripMenuItem, Me.DocumentationToolStripMenuItem})
+        Me.MoreToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NinjaNotesToolStripMenuItem, Me.EmpireUpdateToolStripMenuItem1, Me.EmpireCalendarToolStripMenuItem, Me.EasterEggToolStripMenuItem, Me.EmpireUpdateToolStripMenuItem, Me.BadIdeasToolStripMenuItem, Me.DevelopersToolStripMenuItem, Me.DocumentationToolStripMenuItem})
         Me.MoreToolStripMenuItem.Name = "MoreToolStripMenuItem"
         Me.MoreToolStripMenuItem.Size = New System.Drawing.Size(47, 20)
         Me.MoreToolStripMenuItem.Text = "More"
@@ -691,13 +691,13 @@ Partial Class Form1
         Me.EmpireCalendarToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
         Me.EmpireCalendarToolStripMenuItem.Text = "Empire Calendar"
         '
-        'EstREgToolStripMenuItem
+        'EasterEggToolStripMenuItem
         '
-        Me.EstREgToolStripMenuItem.Name = "EstREgToolStripMenuItem"
-        Me.EstREgToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F8
-        Me.EstREgToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
-        Me.EstREgToolStripMenuItem.Text = "Easter Egg"
-        Me.EstREgToolStripMenuItem.Visible = False
+        Me.EasterEggToolStripMenuItem.Name = "EasterEggToolStripMenuItem"
+        Me.EasterEggToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F8
+        Me.EasterEggToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
+        Me.EasterEggToolStripMenuItem.Text = "Easter Egg"
+        Me.EasterEggToolStripMenuItem.Visible = False
         '
         'EmpireUpdateToolStripMenuItem
         '
@@ -999,7 +999,7 @@ Partial Class Form1
     Friend WithEvents WikipediaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EHowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SourceforgeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EstREgToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EasterEggToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PageSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents EmpireUpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -522,7 +522,7 @@ Public Class Form1
         e.Cancel = True
     End Sub
 
-    Private Sub EstREgToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EstREgToolStripMenuItem.Click
+    Private Sub EasterEggToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EasterEggToolStripMenuItem.Click
         Form5.Show()
     End Sub
 

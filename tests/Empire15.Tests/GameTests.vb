@@ -3,7 +3,7 @@ Public Class GameTests
 
     ' The Ad Hunter game, as More > Easter Egg opens it.
     Private Shared Function Play() As Empire15.Form5
-        Empire15.My.Forms.Form1.EstREgToolStripMenuItem.PerformClick()
+        Empire15.My.Forms.Form1.EasterEggToolStripMenuItem.PerformClick()
         Return Application.OpenForms.OfType(Of Empire15.Form5).Single()
     End Function
 
