@@ -97,10 +97,10 @@ Partial Class Form1
         Me.SearchBarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NinjaNotesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EmpireUpdateToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EmpireUpdateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EmpireCalendarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EasterEggToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EmpireUpdateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UselessTimerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BadIdeasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DevelopersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EmpireBrowserDeveloperNetworkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -664,7 +664,7 @@ Partial Class Form1
         '
         'MoreToolStripMenuItem
         '
-        Me.MoreToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NinjaNotesToolStripMenuItem, Me.EmpireUpdateToolStripMenuItem1, Me.EmpireCalendarToolStripMenuItem, Me.EasterEggToolStripMenuItem, Me.EmpireUpdateToolStripMenuItem, Me.BadIdeasToolStripMenuItem, Me.DevelopersToolStripMenuItem, Me.DocumentationToolStripMenuItem})
+        Me.MoreToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NinjaNotesToolStripMenuItem, Me.EmpireUpdateToolStripMenuItem, Me.EmpireCalendarToolStripMenuItem, Me.EasterEggToolStripMenuItem, Me.UselessTimerToolStripMenuItem, Me.BadIdeasToolStripMenuItem, Me.DevelopersToolStripMenuItem, Me.DocumentationToolStripMenuItem})
         Me.MoreToolStripMenuItem.Name = "MoreToolStripMenuItem"
         Me.MoreToolStripMenuItem.Size = New System.Drawing.Size(47, 20)
         Me.MoreToolStripMenuItem.Text = "More"
@@ -677,13 +677,13 @@ Partial Class Form1
         Me.NinjaNotesToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
         Me.NinjaNotesToolStripMenuItem.Text = "NinjaNotes"
         '
-        'EmpireUpdateToolStripMenuItem1
+        'EmpireUpdateToolStripMenuItem
         '
-        Me.EmpireUpdateToolStripMenuItem1.Image = CType(resources.GetObject("EmpireUpdateToolStripMenuItem1.Image"), System.Drawing.Image)
-        Me.EmpireUpdateToolStripMenuItem1.Name = "EmpireUpdateToolStripMenuItem1"
-        Me.EmpireUpdateToolStripMenuItem1.ShortcutKeys = System.Windows.Forms.Keys.F4
-        Me.EmpireUpdateToolStripMenuItem1.Size = New System.Drawing.Size(171, 22)
-        Me.EmpireUpdateToolStripMenuItem1.Text = "Empire Update"
+        Me.EmpireUpdateToolStripMenuItem.Image = CType(resources.GetObject("EmpireUpdateToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.EmpireUpdateToolStripMenuItem.Name = "EmpireUpdateToolStripMenuItem"
+        Me.EmpireUpdateToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F4
+        Me.EmpireUpdateToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
+        Me.EmpireUpdateToolStripMenuItem.Text = "Empire Update"
         '
         'EmpireCalendarToolStripMenuItem
         '
@@ -699,12 +699,12 @@ Partial Class Form1
         Me.EasterEggToolStripMenuItem.Text = "Easter Egg"
         Me.EasterEggToolStripMenuItem.Visible = False
         '
-        'EmpireUpdateToolStripMenuItem
+        'UselessTimerToolStripMenuItem
         '
-        Me.EmpireUpdateToolStripMenuItem.Name = "EmpireUpdateToolStripMenuItem"
-        Me.EmpireUpdateToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F9
-        Me.EmpireUpdateToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
-        Me.EmpireUpdateToolStripMenuItem.Text = "Useless Timer"
+        Me.UselessTimerToolStripMenuItem.Name = "UselessTimerToolStripMenuItem"
+        Me.UselessTimerToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F9
+        Me.UselessTimerToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
+        Me.UselessTimerToolStripMenuItem.Text = "Useless Timer"
         '
         'BadIdeasToolStripMenuItem
         '
@@ -1002,7 +1002,7 @@ Partial Class Form1
     Friend WithEvents EasterEggToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PageSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents EmpireUpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UselessTimerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FindInPageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BadIdeasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DevelopersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -1016,7 +1016,7 @@ Partial Class Form1
     Friend WithEvents Button6 As System.Windows.Forms.Button
     Friend WithEvents CrashReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
-    Friend WithEvents EmpireUpdateToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EmpireUpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents EmpireCalendarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 

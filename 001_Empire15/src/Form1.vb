@@ -530,7 +530,7 @@ Public Class Form1
         WebBrowser1.ShowPageSetupDialog()
     End Sub
 
-    Private Sub EmpireUpdateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EmpireUpdateToolStripMenuItem.Click
+    Private Sub UselessTimerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UselessTimerToolStripMenuItem.Click
         Form6.Show()
     End Sub
 
@@ -613,7 +613,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub EmpireUpdateToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles EmpireUpdateToolStripMenuItem1.Click
+    Private Sub EmpireUpdateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EmpireUpdateToolStripMenuItem.Click
         Form11.Show()
     End Sub
 

@@ -6,9 +6,9 @@ Public Class WindowTests
         Dim browser = Open()
         Dim items = {(browser.AboutEmpire10ToolStripMenuItem, "About Empire 1.5"),
                      (browser.NinjaNotesToolStripMenuItem, "NinjaNotes"),
-                     (browser.EmpireUpdateToolStripMenuItem, "Useless Timer"),
+                     (browser.UselessTimerToolStripMenuItem, "Useless Timer"),
                      (browser.InternetOptionsToolStripMenuItem, "Internet Options"),
-                     (browser.EmpireUpdateToolStripMenuItem1, "Empire Update"),
+                     (browser.EmpireUpdateToolStripMenuItem, "Empire Update"),
                      (browser.EmpireCalendarToolStripMenuItem, "Empire Calendar")}
         For Each item In items
             item.Item1.PerformClick()
