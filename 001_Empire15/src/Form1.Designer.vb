@@ -84,7 +84,7 @@ Partial Class Form1
         Me.StartPrivateBrowsingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WipeEverythingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.IsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ZoomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
@@ -584,17 +584,17 @@ Partial Class Form1
         '
         'OptionsToolStripMenuItem
         '
-        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.IsToolStripMenuItem, Me.InternetOptionsToolStripMenuItem, Me.PageSetupToolStripMenuItem, Me.SearchBarToolStripMenuItem})
+        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ZoomToolStripMenuItem, Me.InternetOptionsToolStripMenuItem, Me.PageSetupToolStripMenuItem, Me.SearchBarToolStripMenuItem})
         Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
         Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(61, 20)
         Me.OptionsToolStripMenuItem.Text = "Options"
         '
-        'IsToolStripMenuItem
+        'ZoomToolStripMenuItem
         '
-        Me.IsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.ToolStripMenuItem3, Me.ToolStripMenuItem4, Me.ToolStripMenuItem5, Me.ToolStripMenuItem6, Me.ToolStripMenuItem7, Me.ToolStripMenuItem8})
-        Me.IsToolStripMenuItem.Name = "IsToolStripMenuItem"
-        Me.IsToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
-        Me.IsToolStripMenuItem.Text = "Zoom"
+        Me.ZoomToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.ToolStripMenuItem3, Me.ToolStripMenuItem4, Me.ToolStripMenuItem5, Me.ToolStripMenuItem6, Me.ToolStripMenuItem7, Me.ToolStripMenuItem8})
+        Me.ZoomToolStripMenuItem.Name = "ZoomToolStripMenuItem"
+        Me.ZoomToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
+        Me.ZoomToolStripMenuItem.Text = "Zoom"
         '
         'ToolStripMenuItem2
         '
@@ -969,7 +969,7 @@ Partial Class Form1
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents Button10 As System.Windows.Forms.Button
     Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents IsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZoomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DeliciousToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TumblrToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ThingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
