@@ -74,7 +74,7 @@ Partial Class Form1
         Me.DeviantArtToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DeliciousToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TumblrToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ThingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DiggToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RedditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ChattrToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrivacyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -458,7 +458,7 @@ Partial Class Form1
         '
         'SocialToolStripMenuItem
         '
-        Me.SocialToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FacebookToolStripMenuItem, Me.TwitterToolStripMenuItem, Me.LinkedInToolStripMenuItem, Me.DeviantArtToolStripMenuItem, Me.MySpaceToolStripMenuItem, Me.BlogspotToolStripMenuItem, Me.WordPressToolStripMenuItem, Me.GoogleToolStripMenuItem, Me.YahooToolStripMenuItem, Me.AolToolStripMenuItem, Me.WindowsLiveToolStripMenuItem, Me.DeliciousToolStripMenuItem, Me.TumblrToolStripMenuItem, Me.ThingToolStripMenuItem, Me.RedditToolStripMenuItem, Me.ChattrToolStripMenuItem})
+        Me.SocialToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FacebookToolStripMenuItem, Me.TwitterToolStripMenuItem, Me.LinkedInToolStripMenuItem, Me.DeviantArtToolStripMenuItem, Me.MySpaceToolStripMenuItem, Me.BlogspotToolStripMenuItem, Me.WordPressToolStripMenuItem, Me.GoogleToolStripMenuItem, Me.YahooToolStripMenuItem, Me.AolToolStripMenuItem, Me.WindowsLiveToolStripMenuItem, Me.DeliciousToolStripMenuItem, Me.TumblrToolStripMenuItem, Me.DiggToolStripMenuItem, Me.RedditToolStripMenuItem, Me.ChattrToolStripMenuItem})
         Me.SocialToolStripMenuItem.Name = "SocialToolStripMenuItem"
         Me.SocialToolStripMenuItem.Size = New System.Drawing.Size(50, 20)
         Me.SocialToolStripMenuItem.Text = "Social"
@@ -517,14 +517,14 @@ Partial Class Form1
         Me.TumblrToolStripMenuItem.Size = New System.Drawing.Size(203, 22)
         Me.TumblrToolStripMenuItem.Text = "Tumblr"
         '
-        'ThingToolStripMenuItem
+        'DiggToolStripMenuItem
         '
-        Me.ThingToolStripMenuItem.Image = CType(resources.GetObject("ThingToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.ThingToolStripMenuItem.Name = "ThingToolStripMenuItem"
-        Me.ThingToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.Shift) _
+        Me.DiggToolStripMenuItem.Image = CType(resources.GetObject("DiggToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.DiggToolStripMenuItem.Name = "DiggToolStripMenuItem"
+        Me.DiggToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.Shift) _
             Or System.Windows.Forms.Keys.D9), System.Windows.Forms.Keys)
-        Me.ThingToolStripMenuItem.Size = New System.Drawing.Size(203, 22)
-        Me.ThingToolStripMenuItem.Text = "Digg"
+        Me.DiggToolStripMenuItem.Size = New System.Drawing.Size(203, 22)
+        Me.DiggToolStripMenuItem.Text = "Digg"
         '
         'RedditToolStripMenuItem
         '
@@ -972,7 +972,7 @@ Partial Class Form1
     Friend WithEvents ZoomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DeliciousToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TumblrToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ThingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DiggToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RedditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents YouTubeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

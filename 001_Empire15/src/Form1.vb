@@ -282,7 +282,7 @@ Public Class Form1
         WebBrowser1.Navigate("http://www.tumblr.com")
     End Sub
 
-    Private Sub ThingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ThingToolStripMenuItem.Click
+    Private Sub DiggToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DiggToolStripMenuItem.Click
         WebBrowser1.Navigate("http://www.digg.com")
 
     End Sub
