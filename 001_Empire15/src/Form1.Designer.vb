@@ -81,7 +81,7 @@ Partial Class Form1
         Me.HideEverythingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WipeCookiesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WipeCacheToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.StartPrivateBrowsingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WipeHistoryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WipeEverythingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ZoomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -546,7 +546,7 @@ Partial Class Form1
         '
         'PrivacyToolStripMenuItem
         '
-        Me.PrivacyToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HideEverythingToolStripMenuItem, Me.WipeCookiesToolStripMenuItem, Me.WipeCacheToolStripMenuItem, Me.StartPrivateBrowsingToolStripMenuItem, Me.WipeEverythingToolStripMenuItem})
+        Me.PrivacyToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HideEverythingToolStripMenuItem, Me.WipeCookiesToolStripMenuItem, Me.WipeCacheToolStripMenuItem, Me.WipeHistoryToolStripMenuItem, Me.WipeEverythingToolStripMenuItem})
         Me.PrivacyToolStripMenuItem.Name = "PrivacyToolStripMenuItem"
         Me.PrivacyToolStripMenuItem.Size = New System.Drawing.Size(57, 20)
         Me.PrivacyToolStripMenuItem.Text = "Privacy"
@@ -570,11 +570,11 @@ Partial Class Form1
         Me.WipeCacheToolStripMenuItem.Size = New System.Drawing.Size(184, 22)
         Me.WipeCacheToolStripMenuItem.Text = "Wipe Cache"
         '
-        'StartPrivateBrowsingToolStripMenuItem
+        'WipeHistoryToolStripMenuItem
         '
-        Me.StartPrivateBrowsingToolStripMenuItem.Name = "StartPrivateBrowsingToolStripMenuItem"
-        Me.StartPrivateBrowsingToolStripMenuItem.Size = New System.Drawing.Size(184, 22)
-        Me.StartPrivateBrowsingToolStripMenuItem.Text = "Wipe History"
+        Me.WipeHistoryToolStripMenuItem.Name = "WipeHistoryToolStripMenuItem"
+        Me.WipeHistoryToolStripMenuItem.Size = New System.Drawing.Size(184, 22)
+        Me.WipeHistoryToolStripMenuItem.Text = "Wipe History"
         '
         'WipeEverythingToolStripMenuItem
         '
@@ -988,7 +988,7 @@ Partial Class Form1
     Friend WithEvents WipeCookiesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WipeCacheToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WipeEverythingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents StartPrivateBrowsingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WipeHistoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MoreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NinjaNotesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InternetOptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -384,7 +384,7 @@ Public Class Form1
         System.Diagnostics.Process.Start("rundll32.exe", "InetCpl.cpl,ClearMyTracksByProcess 8")
     End Sub
 
-    Private Sub StartPrivateBrowsingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StartPrivateBrowsingToolStripMenuItem.Click
+    Private Sub WipeHistoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WipeHistoryToolStripMenuItem.Click
         System.Diagnostics.Process.Start("rundll32.exe", "InetCpl.cpl,ClearMyTracksByProcess 1")
     End Sub
 
