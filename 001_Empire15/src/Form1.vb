@@ -17,7 +17,6 @@ Public Class Form1
             Button10.PerformClick()
         End If
 
-        Dim URL As String = TextBox1.Text
         ' Typing about:empire in exactly this case loads the home page; EndsWith works because the
         ' typed text closes the ToString result.
         If TextBox1.Text.StartsWith("about") And TextBox1.ToString.EndsWith("empire") Then
