@@ -192,10 +192,10 @@ Public Class Form1
     End Sub
 
     Private Sub Browse_pro(sender As Object, e As WebBrowserProgressChangedEventArgs)
-        Dim tol As Double = CType(e.CurrentProgress, System.Double)
-        Dim total As Double = CType(e.MaximumProgress, System.Double)
+        Dim current As Double = e.CurrentProgress
+        Dim total As Double = e.MaximumProgress
         ' Scales progress to 0 to 100; 50 of 200 gives 25.
-        ProgressBar1.Value = CInt((tol / total) * 100)
+        ProgressBar1.Value = CInt((current / total) * 100)
 
     End Sub
 
